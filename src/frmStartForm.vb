@@ -1,0 +1,38 @@
+Public Class frmStartForm
+
+    Private blnStatesGame As Boolean
+
+    ''' <summary>
+    ''' True selects the states game and False the capitals game.
+    ''' </summary>
+    Public Property stateOfGame() As Boolean
+
+        Get
+            Return blnStatesGame
+        End Get
+
+        Set(ByVal value As Boolean)
+            blnStatesGame = value
+        End Set
+
+    End Property
+
+    Private Sub btStates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStates.Click
+
+        stateOfGame = True
+        ' The flag must be set before Show, because frmMainGame reads it in its Load handler.
+        frmMainGame.Show()
+
+    End Sub
+
+    Private Sub btCapitals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCapitals.Click
+
+        stateOfGame = False
+        frmMainGame.Show()
+
+    End Sub
+
+    Private Sub frmStartForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class
