@@ -4,18 +4,49 @@ Public Class frmMainGame
     Private Const stateString As String = "In what state is the capital of "
     Private Const locate As String = " located in"
     Private randomNumber As New Random
+    Private intQuestion As Integer
 
     Private Sub frmMainGame_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' True means guess states: the question names a capital and the answers are states.
         If frmStartForm.stateOfGame.Equals(True) Then
-            ' Next(49) yields an index from 0 to 48.
-            Me.lblQuestion.Text = stateString & capitals(randomNumber.Next(49)).ToString & locate
             Me.cmbAnswer.Items.AddRange(states)
         Else
-            Me.lblQuestion.Text = capitalString & states(randomNumber.Next(49)).ToString
             Me.cmbAnswer.Items.AddRange(capitals)
         End If
+        NextQuestion()
+
+    End Sub
+
+    Private Sub NextQuestion()
+
+        ' Next(states.Length) yields an index from 0 to 49, one for each state.
+        intQuestion = randomNumber.Next(states.Length)
+        If frmStartForm.stateOfGame.Equals(True) Then
+            Me.lblQuestion.Text = stateString & capitals(intQuestion).ToString & locate
+        Else
+            Me.lblQuestion.Text = capitalString & states(intQuestion).ToString
+        End If
+
+    End Sub
+
+    Private Sub btnEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnter.Click
+
+        Dim strAnswer As String = capitals(intQuestion)
+        If frmStartForm.stateOfGame.Equals(True) Then strAnswer = states(intQuestion)
+
+        If cmbAnswer.Text = strAnswer Then
+            MessageBox.Show("The answer is " & strAnswer, "Correct")
+        Else
+            MessageBox.Show("The right answer is " & strAnswer, "Wrong")
+        End If
+        NextQuestion()
+
+    End Sub
+
+    Private Sub btnSkip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSkip.Click
+
+        NextQuestion()
 
     End Sub
 
