@@ -21,6 +21,8 @@ Partial Class frmStartForm
     Private Sub InitializeComponent()
         Me.btStates = New System.Windows.Forms.Button
         Me.btCapitals = New System.Windows.Forms.Button
+        Me.btStateInfo = New System.Windows.Forms.Button
+        Me.btSettings = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'btStates
@@ -41,11 +43,31 @@ Partial Class frmStartForm
         Me.btCapitals.Text = "Guess Capitals"
         Me.btCapitals.UseVisualStyleBackColor = True
         '
+        'btStateInfo
+        '
+        Me.btStateInfo.Location = New System.Drawing.Point(80, 150)
+        Me.btStateInfo.Name = "btStateInfo"
+        Me.btStateInfo.Size = New System.Drawing.Size(92, 23)
+        Me.btStateInfo.TabIndex = 2
+        Me.btStateInfo.Text = "State Info"
+        Me.btStateInfo.UseVisualStyleBackColor = True
+        '
+        'btSettings
+        '
+        Me.btSettings.Location = New System.Drawing.Point(219, 150)
+        Me.btSettings.Name = "btSettings"
+        Me.btSettings.Size = New System.Drawing.Size(92, 23)
+        Me.btSettings.TabIndex = 3
+        Me.btSettings.Text = "Settings"
+        Me.btSettings.UseVisualStyleBackColor = True
+        '
         'frmStartForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(391, 224)
+        Me.Controls.Add(Me.btSettings)
+        Me.Controls.Add(Me.btStateInfo)
         Me.Controls.Add(Me.btCapitals)
         Me.Controls.Add(Me.btStates)
         Me.Name = "frmStartForm"
@@ -56,5 +78,7 @@ Partial Class frmStartForm
     End Sub
     Friend WithEvents btStates As System.Windows.Forms.Button
     Friend WithEvents btCapitals As System.Windows.Forms.Button
+    Friend WithEvents btStateInfo As System.Windows.Forms.Button
+    Friend WithEvents btSettings As System.Windows.Forms.Button
 
 End Class

@@ -32,6 +32,18 @@ Public Class frmStartForm
 
     End Sub
 
+    Private Sub btStateInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStateInfo.Click
+
+        frmAddStateInfo.Show()
+
+    End Sub
+
+    Private Sub btSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSettings.Click
+
+        frmSettings.Show()
+
+    End Sub
+
     Private Sub frmStartForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub

@@ -1,15 +1,22 @@
-Public Class GameTests
+' Tests go through the default form instances, as the start window joins them.
+Public Class StartFormTests
 
     ' Clicks a start window button and returns the game window it opens.
     Private Shared Function StartGame(ByVal button As Func(Of frmStartForm, Button)) As frmMainGame
-        StateGame.My.MyProject.Forms.frmStartForm.Show()
-        button(StateGame.My.MyProject.Forms.frmStartForm).PerformClick()
+        Click(button)
         Return StateGame.My.MyProject.Forms.frmMainGame
     End Function
 
+    Private Shared Sub Click(ByVal button As Func(Of frmStartForm, Button))
+        StateGame.My.MyProject.Forms.frmStartForm.Show()
+        button(StateGame.My.MyProject.Forms.frmStartForm).PerformClick()
+    End Sub
+
+    ' Closes every open window, so that the next test loads fresh default instances.
     Private Shared Sub CloseAll()
-        StateGame.My.MyProject.Forms.frmMainGame.Close()
-        StateGame.My.MyProject.Forms.frmStartForm.Close()
+        For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            openForm.Close()
+        Next
     End Sub
 
     ' The index of the entry that the question shown asks about.
@@ -91,6 +98,32 @@ Public Class GameTests
             game.lblQuestion.Text = ""
             Assert.Null(ClickAndCloseMessage(game.btnSkip))
             Asked(game)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StateInfoListsTheStatesAndShowsTheFactsOfTheOneChosen()
+        Click(Function(f) f.btStateInfo)
+        Dim info = StateGame.My.MyProject.Forms.frmAddStateInfo
+        Try
+            Assert.True(info.Visible)
+            Assert.Equal(states, info.lbStates.Items.Cast(Of String)())
+            info.lbStates.SelectedItem = "Alaska"
+            Assert.Equal({"Alaska", "Juneau", "1959", "Forget-me-not", "Willow Ptarmigan"}, {info.txtStateName.Text, info.txtCapital.Text, info.txtYear.Text, info.txtStateFlower.Text, info.txtStateBird.Text})
+            info.lbStates.SelectedItem = "Wyoming"
+            Assert.Equal({"Wyoming", "Cheyenne", "1890", "Indian Paintbrush", "Western Meadowlark"}, {info.txtStateName.Text, info.txtCapital.Text, info.txtYear.Text, info.txtStateFlower.Text, info.txtStateBird.Text})
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SettingsOpensTheSettingsWindow()
+        Click(Function(f) f.btSettings)
+        Try
+            Assert.True(StateGame.My.MyProject.Forms.frmSettings.Visible)
         Finally
             CloseAll()
         End Try
