@@ -300,9 +300,17 @@ Public Class State
 
     Public Sub AddAreaCodes(ByVal areaCodes() As Integer)
 
+        For Each areaCode As Integer In areaCodes
+            AddAreaCode(areaCode)
+        Next
+
     End Sub
 
     Public Sub AddAreaCode(ByVal areaCode As Integer)
+
+        Dim count As Integer = If(m_areaCodes Is Nothing, 0, m_areaCodes.Length)
+        ReDim Preserve m_areaCodes(count)
+        m_areaCodes(count) = areaCode
 
     End Sub
     'Fields
