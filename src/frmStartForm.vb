@@ -19,6 +19,8 @@ Public Class frmStartForm
 
     Private Sub btStates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btStates.Click
 
+        ' A game window open in the other mode is closed, so that Show loads a new one.
+        If Not stateOfGame Then frmMainGame.Close()
         stateOfGame = True
         ' The flag must be set before Show, because frmMainGame reads it in its Load handler.
         frmMainGame.Show()
@@ -27,6 +29,7 @@ Public Class frmStartForm
 
     Private Sub btCapitals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCapitals.Click
 
+        If stateOfGame Then frmMainGame.Close()
         stateOfGame = False
         frmMainGame.Show()
 
