@@ -9,7 +9,7 @@ Public Class frmMainGame
     Private Sub frmMainGame_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' True means guess states: the question names a capital and the answers are states.
-        If frmStartForm.stateOfGame.Equals(True) Then
+        If frmStartForm.stateOfGame Then
             Me.cmbAnswer.Items.AddRange(states)
         Else
             Me.cmbAnswer.Items.AddRange(capitals)
@@ -22,10 +22,10 @@ Public Class frmMainGame
 
         ' Next(states.Length) yields an index from 0 to 49, one for each state.
         intQuestion = randomNumber.Next(states.Length)
-        If frmStartForm.stateOfGame.Equals(True) Then
-            Me.lblQuestion.Text = stateString & capitals(intQuestion).ToString & locate
+        If frmStartForm.stateOfGame Then
+            Me.lblQuestion.Text = stateString & capitals(intQuestion) & locate
         Else
-            Me.lblQuestion.Text = capitalString & states(intQuestion).ToString
+            Me.lblQuestion.Text = capitalString & states(intQuestion)
         End If
 
     End Sub
@@ -33,7 +33,7 @@ Public Class frmMainGame
     Private Sub btnEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnter.Click
 
         Dim strAnswer As String = capitals(intQuestion)
-        If frmStartForm.stateOfGame.Equals(True) Then strAnswer = states(intQuestion)
+        If frmStartForm.stateOfGame Then strAnswer = states(intQuestion)
 
         If cmbAnswer.Text = strAnswer Then
             MessageBox.Show("The answer is " & strAnswer, "Correct")
